@@ -54,4 +54,42 @@ Module Rutinas
         jlVal = Val(stNueva)
 
     End Function
+
+    Public Function HayArchivo(ByVal stArchivo As String) As Boolean
+
+        HayArchivo = IO.File.Exists(stArchivo)
+
+    End Function
+
+    ''' <summary>
+    ''' Encodes a value for the settings file: four hex digits a character, its code mixed with its
+    ''' position. DesEncripta turns it back; empty text stays empty.
+    ''' </summary>
+    Public Function Encripta(ByVal stTexto As String) As String
+
+        Dim stCifrado As String = Space(0)
+
+        For inPosicion As Integer = 1 To Len(stTexto)
+            stCifrado &= Right("000" & Hex(AscW(Mid(stTexto, inPosicion, 1)) Xor Mezcla(inPosicion)), 4)
+        Next
+        Encripta = stCifrado
+
+    End Function
+
+    Public Function DesEncripta(ByVal stCifrado As String) As String
+
+        Dim stTexto As String = Space(0)
+
+        For inPosicion As Integer = 1 To Len(stCifrado) \ 4
+            stTexto &= ChrW(Convert.ToInt32(Mid(stCifrado, 4 * inPosicion - 3, 4), 16) Xor Mezcla(inPosicion))
+        Next
+        DesEncripta = stTexto
+
+    End Function
+
+    Private Function Mezcla(ByVal inPosicion As Integer) As Integer
+
+        Mezcla = (inPosicion * 37 + 77) Mod 256
+
+    End Function
 End Module
