@@ -15,11 +15,7 @@ Module Inicio
     Public Sub Main()
 
         cApp.cElINI = My.Application.Info.DirectoryPath & "\MonitorDePedidos.ini"
-        If LeerDeConexion(deBdD, cApp.cElINI, PLUGINMONITOR) Then
-            Environment.ExitCode = 0
-        Else
-            Environment.ExitCode = 1
-        End If
+        Environment.ExitCode = If(LeerDeConexion(deBdD, cApp.cElINI, PLUGINMONITOR), 0, 1)
 
     End Sub
 
