@@ -23,17 +23,26 @@ Public Class BasesDD
 
         Try
             If cnn.State <> ConnectionState.Closed Then cnn.Close()
-            cnn.ConnectionString = "Driver={MariaDB Unicode};Server=" & deConexion.cRuta _
+            cnn.ConnectionString = "Driver={MariaDB Unicode};Server=" & EntreLlaves(deConexion.cRuta) _
                                    & ";Port=" & deConexion.cPuerto _
-                                   & ";Database=" & stBase _
-                                   & ";Uid=" & deConexion.cUsuario _
-                                   & ";Pwd=" & deConexion.cPassword & ";"
+                                   & ";Database=" & EntreLlaves(stBase) _
+                                   & ";Uid=" & EntreLlaves(deConexion.cUsuario) _
+                                   & ";Pwd=" & EntreLlaves(deConexion.cPassword) & ";"
             cnn.Open()
             AbrirBdD = True
         Catch ex As Exception
             If blAvisar Then MsgBox(ex.Message, vbExclamation, "Conexión")
             AbrirBdD = False
         End Try
+
+    End Function
+
+    ''' <summary>
+    ''' A value of the connection string in braces, so ";" and "}" in it don't end it early.
+    ''' </summary>
+    Private Function EntreLlaves(ByVal stValor As String) As String
+
+        EntreLlaves = "{" & Replace(stValor, "}", "}}") & "}"
 
     End Function
 

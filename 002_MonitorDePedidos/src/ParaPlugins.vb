@@ -19,9 +19,9 @@ Module ParaPlugins
         ' Settings are re-read on every pass, so the attempt after the dialog closes uses whatever
         ' the settings file then holds.
         Do While True
-            deBaseDD.cPuerto = CInt(LeerInicialesDelIni(stSeccion, _
+            deBaseDD.cPuerto = CInt(Val(LeerInicialesDelIni(stSeccion, _
                                 "Puerto", _
-                                CStr(3306), cApp.cElINI))
+                                CStr(3306), cApp.cElINI)))
             ' The default is passed through Encripta so it is stored in the same form as a real
             ' password. DesEncripta then turns it back into the marker, which means an empty
             ' password.

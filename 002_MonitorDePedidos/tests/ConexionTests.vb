@@ -39,6 +39,43 @@ Public Class ConexionTests
     End Sub
 
     <Fact>
+    Public Sub UnPuertoConLetraYUnaContraseñaConPuntoYComaConectan()
+
+        Dim stIni As String = IniNuevo()
+        Dim deLocal As New BasesDD With {.cRuta = "localhost", .cPuerto = 3306, .cUsuario = "root", .cPassword = ""}
+        Dim deUsuario As New BasesDD With {.cRuta = "localhost", .cPuerto = 3306, .cUsuario = "prueba_llaves", .cPassword = "a;b}c"}
+        Dim cnn As New Odbc.OdbcConnection
+        Dim cnnUsuario As New Odbc.OdbcConnection
+        Dim cmd As New Odbc.OdbcCommand("Create Procedure prueba_crear_usuario(clave Text) Execute Immediate " _
+                                        & "Concat('Create User prueba_llaves@localhost Identified By ', Quote(clave))", cnn)
+
+        ' The port is read as far as it is a number.
+        Call New DeINIs().EscribeIni(stSeccion, "Puerto", "3306x", stIni)
+        Assert.True(LeerDeConexion(deBdD, stIni))
+
+        Assert.True(deLocal.AbrirBdD(cnn, "datos1", deLocal, False))
+        Try
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "Call prueba_crear_usuario(?)"
+            cmd.Parameters.AddWithValue("Clave", deUsuario.cPassword)
+            cmd.ExecuteNonQuery()
+            Assert.True(deUsuario.AbrirBdD(cnnUsuario, "information_schema", deUsuario, False))
+        Finally
+            Try
+                cnnUsuario.Close()
+                cmd.Parameters.Clear()
+                For Each stSql As String In {"Drop Procedure If Exists prueba_crear_usuario", "Drop User If Exists prueba_llaves@localhost"}
+                    cmd.CommandText = stSql
+                    cmd.ExecuteNonQuery()
+                Next
+            Finally
+                cnn.Close()
+            End Try
+        End Try
+
+    End Sub
+
+    <Fact>
     Public Sub ElPluginCompradoSeLeeDeLasFilasDeLaLicencia()
 
         Const inLicencia As Integer = 4321
