@@ -40,9 +40,6 @@ Module ParaPlugins
                             "datos1", _
                             cApp.cElINI)
 
-            Dim cnnBdD As New Odbc.OdbcConnection
-
-
             If deBdD.AbrirBdD(cApp.cnnBdD, deBaseDD.cMiBase, deBdD, False) Then
                 Exit Do
             Else
