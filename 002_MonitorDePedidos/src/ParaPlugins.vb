@@ -21,7 +21,7 @@ Module ParaPlugins
         Do While True
             deBaseDD.cPuerto = CInt(Val(LeerInicialesDelIni(stSeccion, _
                                 "Puerto", _
-                                CStr(3306), cApp.cElINI)))
+                                "3306", cApp.cElINI)))
             ' The default is passed through Encripta so it is stored in the same form as a real
             ' password. DesEncripta then turns it back into the marker, which means an empty
             ' password.

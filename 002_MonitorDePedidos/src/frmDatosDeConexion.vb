@@ -53,7 +53,7 @@ Public Class frmDatosDeConexion
         txtUsuario.Text = DesEncripta(LeerInicialesDelIni(stSeccion, "Usuario", Encripta("root"), cApp.cElINI))
         txtContraseña.Text = DesEncripta(LeerInicialesDelIni(stSeccion, "Contraseña", Encripta("DATO VACIO"), cApp.cElINI))
         If txtContraseña.Text = "DATO VACIO" Then txtContraseña.Text = Space(0)
-        txtPuerto.Text = LeerInicialesDelIni(stSeccion, "Puerto", CStr(3306), cApp.cElINI)
+        txtPuerto.Text = LeerInicialesDelIni(stSeccion, "Puerto", "3306", cApp.cElINI)
         txtBase.Text = LeerInicialesDelIni(stSeccion, "Base de datos a usar", "datos1", cApp.cElINI)
 
     End Sub
